@@ -1,0 +1,8 @@
+''' <summary>
+''' The three arrays are parallel, so one index means one pupil.
+''' </summary>
+Public Module Adat
+    Public Név() As String = {"Aliz", "Béla", "Cili", "Dani", "Ernő"}
+    Public Magasság() As Integer = {165, 175, 168, 172, 175}
+    Public Fiú() As Boolean = {False, True, False, True, True}
+End Module
