@@ -1,0 +1,39 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+' Windows Forms under Mono must not be driven from several threads at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>The form programs' buttons, clicked on the shown form (a hidden one takes no click).</summary>
+Public Class FormTests
+
+    Private Shared Sub Click(ByVal form As Form, ByVal button As String)
+        If Not form.Visible Then form.Show()
+        CType(form.Controls(button), Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Gy8ListsThePrimesUpToN()
+        Using form As New gy8.Form1()
+            form.Controls("TextBox1").Text = "30"
+            Click(form, "Button1")
+            Assert.Equal("2; 3; 5; 7; 11; 13; 17; 19; 23; 29; ", form.Controls("Label1").Text)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 49 is the square of 7, the last prime up to its root; a smaller N on the same form starts anew.
+    ''' </summary>
+    <Fact>
+    Public Sub Gy8SieveReachesTheRootOfNAndStartsAnew()
+        Using form As New gy8.Form1()
+            form.Controls("TextBox1").Text = "49"
+            Click(form, "Button1")
+            Assert.EndsWith("; 43; 47; ", form.Controls("Label1").Text)
+            form.Controls("TextBox1").Text = "10"
+            Click(form, "Button1")
+            Assert.Equal("2; 3; 5; 7; ", form.Controls("Label1").Text)
+        End Using
+    End Sub
+
+End Class
