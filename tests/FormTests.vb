@@ -36,4 +36,17 @@ Public Class FormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Gy1SelectsTheHeightsOver170ByBothLoops()
+        Dim heights As String = "175" & vbCrLf & "172" & vbCrLf & "175" & vbCrLf
+        Using form As New gy1.Form1()
+            For Each pair As String() In {New String() {"Button1", "Label1"}, New String() {"Button2", "Label2"}}
+                Click(form, pair(0))
+                Assert.Equal(heights, form.Controls(pair(1)).Text)
+                Click(form, pair(0))
+                Assert.Equal(heights, form.Controls(pair(1)).Text)
+            Next
+        End Using
+    End Sub
+
 End Class
