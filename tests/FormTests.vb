@@ -49,4 +49,22 @@ Public Class FormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Gy3ComparesTheLetters()
+        Using form As New gy3.Form1()
+            Click(form, "Button1")
+            Dim lines As String() = form.Controls("TextBox1").Text.Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries)
+            Assert.Equal(68, lines.Length)
+            Assert.Equal("a kisebb, mint á", lines(0))
+            Assert.Equal("á nagyobb, mint b", lines(1))
+            Assert.Equal("y kisebb, mint z", lines(33))
+            Assert.Equal("A kisebb, mint Á", lines(34))
+            Click(form, "Button2")
+            lines = form.Controls("TextBox2").Text.Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries)
+            Assert.Equal(35, lines.Length)
+            Assert.Equal("a nagyobb, mint A", lines(0))
+            Assert.Equal("ű nagyobb, mint Ű", lines(29))
+        End Using
+    End Sub
+
 End Class
