@@ -36,6 +36,18 @@ Public Class FormTests
         End Using
     End Sub
 
+    ''' <summary>An N that is no whole number from 0 to 10000, the sieve's last index, is refused on the form.</summary>
+    <Fact>
+    Public Sub Gy8RefusesAnNOutsideTheSieve()
+        Using form As New gy8.Form1()
+            For Each text As String In {"", "harminc", "10001", "-5"}
+                form.Controls("TextBox1").Text = text
+                Click(form, "Button1")
+                Assert.StartsWith("N ", form.Controls("Label1").Text)
+            Next
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Gy1SelectsTheHeightsOver170ByBothLoops()
         Dim heights As String = "175" & vbCrLf & "172" & vbCrLf & "175" & vbCrLf

@@ -7,7 +7,10 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Label1.Text = ""
-        N = TextBox1.Text
+        If Not Integer.TryParse(TextBox1.Text, N) OrElse N < 0 OrElse N > 10000 Then
+            Label1.Text = "N egész szám legyen 0 és 10000 között!"
+            Exit Sub
+        End If
         For I = 2 To N
             Prím(I) = True
         Next
