@@ -50,8 +50,8 @@ Public Class ConsoleTests
                     column += 1
                 End If
             Next
-            For row = 0 To 30
-                For column = 0 To 30
+            For row = 0 To 29
+                For column = 0 To 29
                     Dim blue As Boolean = column >= 8 AndAlso column <= 25 AndAlso row >= 5 AndAlso row <= 20
                     Assert.True(cells(row, column) = If(blue, 4, 3), "row " & row & ", column " & column & ": " & cells(row, column))
                 Next

@@ -8,8 +8,8 @@ Module Module1
 
         ' BackgroundColor affects only later writes, so each cell is coloured by writing a space.
         Console.BackgroundColor = ConsoleColor.Yellow
-        For I = 0 To 30
-            For J = 0 To 30
+        For I = 0 To 29
+            For J = 0 To 29
                 Console.CursorLeft = I
                 Console.CursorTop = J
                 Console.Write(" ")
