@@ -28,7 +28,7 @@ Public Class Form1
             End If
         Next I
         For I = 1 To Darab1
-            Label1.Text = Label1.Text & CStr(Újtömb1(I)) & Chr(13) & Chr(10)
+            Label1.Text = Label1.Text & CStr(Újtömb1(I)) & vbCrLf
         Next I
     End Sub
 
@@ -43,7 +43,7 @@ Public Class Form1
             End If
         Next
         For I = 1 To Darab2
-            Label2.Text = Label2.Text & CStr(Újtömb2(I)) & Chr(13) & Chr(10)
+            Label2.Text = Label2.Text & CStr(Újtömb2(I)) & vbCrLf
         Next I
     End Sub
 End Class
