@@ -19,7 +19,7 @@ namespace gy7.My {
         [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
         [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Advanced)]
         private static void AutoSaveSettings(global::System.Object sender, global::System.EventArgs e) {
-            if (global::Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(global::Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(global::gy7.My.MyProject.Application.SaveMySettingsOnExit))) {
+            if (global::gy7.My.MyProject.Application.SaveMySettingsOnExit) {
                 global::gy7.My.MySettingsProperty.Settings.Save();
             }
         }
@@ -27,17 +27,11 @@ namespace gy7.My {
         public static MySettings Default {
             get {
                 if ((addedHandler == false)) {
-                    object objectValue = global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(addedHandlerLockObject);
-                    global::Microsoft.VisualBasic.CompilerServices.ObjectFlowControl.CheckForSyncLockOnValueType(objectValue);
-                    global::System.Threading.Monitor.Enter(objectValue);
-                    try {
+                    lock (addedHandlerLockObject) {
                         if ((addedHandler == false)) {
                             global::gy7.My.MyProject.Application.Shutdown += new Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler(MySettings.AutoSaveSettings);
                             addedHandler = true;
                         }
-                    }
-                    finally {
-                        global::System.Threading.Monitor.Exit(objectValue);
                     }
                 }
                 return defaultInstance;
